@@ -132,6 +132,7 @@ Public Class Protocol1
                 txtPara1.Text = Format$(sumBP(1) / countSumBP, "0.####0")
                 txtPara2.Text = Format$(sumBP(2) / countSumBP, "0.####0")
                 txtPara3.Text = Format$(sumBP(3) / countSumBP, "0.####0")
+                txtPara4.Text = Format$(sumBP(4) / countSumBP, "0.####0")
                 valueY = Log10(sumgMIN / countSumgMIN) : txtgMIN.Text = Format$(valueY, "#0.#####0") ' record average as MIN
 
 
@@ -167,8 +168,8 @@ Public Class Protocol1
 
         For ii = 1 To NumPara ' choice of Paramaters randomly
             valueRND = gRND.NextDouble()
-            ' Each factor is drawn uniformly in 1 ± scf1/2. With scf1 = 3 that is -0.5 to 2.5,
-            ' before the clamp below.
+            ' Each factor is drawn uniformly in 1 ± scf1/2, scf1 being the field's value. With scf1 = 0.2
+            ' that is 0.9 to 1.1, before the clamp below.
             BP(ii) = 1 + (valueRND - 0.5) * scf1
             If BP(ii) < initialStp Then BP(ii) = initialStp
 
@@ -250,7 +251,7 @@ Public Class Protocol1
         ER.beta = ER.std_beta * ER.sf_B
         ER.gamma = ER.std_gamma * ER.sf_G
         ER.nH = ER.std_nH * ER.sf_nH
-        originalScf = CDbl(txtscf.Text)
+        scf1 = CDbl(txtscf.Text)
         ' CLng(CDbl(...)) accepts decimal text and rounds it to whole milliseconds.
         leftBound = CLng(CDbl(txtLlimit.Text))
         rightBound = CLng(CDbl(txtRlimit.Text))

@@ -239,7 +239,7 @@ Public Class Graph2018
             ' -UnitY turns the height into a positive pixel count: with UnitY -51, a height of 2
             ' gives 102 px.
             myHeight = -UnitY * height
-            g.DrawRectangle(color, myX, myY, myWidth, myHeight)
+            g.DrawRectangle(color, myX, myY - myHeight, myWidth, myHeight)
             flushTimer.Enabled = True
         Catch ex As Exception
         End Try
@@ -276,11 +276,10 @@ Public Class Graph2018
         Dim myX2 As Integer
         Dim myY2 As Integer
         myX1 = GOriginX + UnitX * (valueX - minX)
-        ' The line always spans the full plot height, from maxY down to minY, with a 3 px circle
-        ' at the top end.
-        myY1 = GOriginY + UnitY * (maxY - minY)
+        ' The line spans from maxY1 down to minY1, with a 3 px circle at the top end.
+        myY1 = GOriginY + UnitY * (maxY1 - minY)
         myX2 = GOriginX + UnitX * (valueX - minX)
-        myY2 = GOriginY + UnitY * (minY - minY)
+        myY2 = GOriginY + UnitY * (minY1 - minY)
         g.DrawLine(color, myX1, myY1, myX2, myY2)
         g.DrawEllipse(color, myX1, myY1, 3, 3)
         flushTimer.Enabled = True
@@ -310,7 +309,7 @@ Public Class Graph2018
         Call PlotArea(valueX, currentsArray, pensArray, False, 0)
     End Sub
     Sub PlotArea(ByVal valueX As Double, ByVal currentsArray() As Double, ByVal pensArray() As Pen, ByVal total As Boolean)
-        Call PlotArea(valueX, currentsArray, pensArray, True, CDbl(total))
+        Call PlotArea(valueX, currentsArray, pensArray, total, 0)
     End Sub
     ''' <summary>
     ''' Positive values stack upward from zero in vfin, and zero or negative values stack downward
