@@ -35,6 +35,10 @@ Public Class ProtocolTests
         Return True
     End Function
 
+    Private Shared Sub ReadForm(form As Protocol1)
+        GetType(Protocol1).GetMethod("ReadForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
+    End Sub
+
     <Fact>
     Public Sub WindowOpensWithItsResources()
         Using form As New Protocol1()
@@ -69,7 +73,7 @@ Public Class ProtocolTests
     Public Sub StartingFactorsFollowTheScfField()
         Using form As New Protocol1()
             form.txtscf.Text = "0.4"
-            GetType(Protocol1).GetMethod("ReadForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
+            ReadForm(form)
             For draw = 1 To 50
                 form.PreparePatternSearch()
                 For i = 1 To form.NumPara
@@ -82,7 +86,7 @@ Public Class ProtocolTests
     <Fact>
     Public Sub GivenEquationMovesANegativeFactorToMinimum()
         Using form As New Protocol1()
-            GetType(Protocol1).GetMethod("ReadForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, Nothing)
+            ReadForm(form)
             form.DefineGraph()
             form.NP(1) = -0.5 : form.NP(2) = 1 : form.NP(3) = 1 : form.NP(4) = 1
             form.givenEquation()
