@@ -45,6 +45,13 @@ Public Class Protocol1
     Public Sub cbStart_Click(sender As Object, e As EventArgs) Handles cbStart.Click
         Dim x As String = Reflection.Assembly.GetExecutingAssembly().Location
         TextBox4.Text = x
+        ' Text that is not a number is reported here, and Start stays for the next try.
+        Try
+            ReadForm()
+        Catch ex As InvalidCastException
+            TextBox4.Text = ex.Message
+            Exit Sub
+        End Try
         ' The button stays hidden while the run goes on, because DoEvents would otherwise let
         ' Start be clicked again mid-run.
         cbStart.Visible = False
@@ -57,7 +64,6 @@ Public Class Protocol1
         End If
 
         DrawAxses()
-        ReadForm()
 
         Call simulateExpData(dt)
         ' Target must be copied out now. Every later givenEquation call reruns simulateExpData and
@@ -165,6 +171,7 @@ Public Class Protocol1
 
 
     Sub PreparePatternSearch()
+        initialStp = 0.01
 
         For ii = 1 To NumPara ' choice of Paramaters randomly
             valueRND = gRND.NextDouble()
@@ -186,7 +193,6 @@ Public Class Protocol1
         For ii = 1 To NumPara
             NP(ii) = BP(ii)
         Next ii
-        initialStp = 0.01
         Stp = initialStp
         CrtStp = 0.000001
         ' 0.01 shrinks by 0.25 per failed exploration. After 7 cuts it is about 6.1e-7, the first
@@ -355,7 +361,7 @@ Public Class Protocol1
     End Sub
 
     Private Sub PlotBPMSE()
-        valueY = Log10(MSE)
+        valueY = Log10(MIN)
 
 
         graphBP1.PlotLine(oldBP(1), oldvalueY, BP(1), valueY, Color.Black, 1)
@@ -562,6 +568,8 @@ line11:
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' Before the first Start there are no graphs to clear.
+        If FirstDefinition Then Exit Sub
         graphBP1.Clear()
         graphBP2.Clear()
         graphBP3.Clear()

@@ -26,17 +26,18 @@ Public Class Graph2018
         Function Pen(ByVal gradientVariable As Double)
             If gradientVariable >= maxGradient Then
                 maxGradient = gradientVariable
-            ElseIf gradientVariable < minGradient Then
+            End If
+            If gradientVariable < minGradient Then
                 minGradient = gradientVariable
             End If
             ' One Pen instance is recoloured and returned on every call, so a pen from an earlier
-            ' call takes the newest colour; draw with it before calling again. Because of the
-            ' ElseIf, a call widens only one bound. With a range of 0 to 2, value 1 gives 127.5,
-            ' which Math.Round takes to 128: red 128, blue 127.
+            ' call takes the newest colour; draw with it before calling again. The first value sets
+            ' both bounds, and its empty range gives NaN, drawn blue. With a range of 0 to 2, value
+            ' 1 gives 127.5, which Math.Round takes to 128: red 128, blue 127.
             colorValue = Math.Round((gradientVariable - minGradient) / (maxGradient - minGradient) * 255)
             If colorValue > 255 Then
                 colorValue = 255
-            ElseIf colorValue < 0 Then
+            ElseIf colorValue < 0 OrElse Double.IsNaN(colorValue) Then
                 colorValue = 0
             End If
             currentPen.Color = FromArgb(colorValue, 0, 255 - colorValue)
@@ -85,9 +86,11 @@ Public Class Graph2018
     ''' (40, 270), plot size 340x255, and with X 0..10 UnitX is 34 px per unit.
     ''' </summary>
     Sub Initialize(ByVal min_X As Double, ByVal max_X As Double, ByVal min_Y As Double, ByVal max_Y As Double, Optional ByVal antiAlias As Boolean = True)
+        If g IsNot Nothing Then g.Dispose() : PBorigin.Image.Dispose()
         PBorigin.Image = New Bitmap(PBorigin.ClientRectangle.Width, PBorigin.ClientRectangle.Height)
         ' 1000 / 30 is stored as 33 ms.
         flushTimer.Interval = 1000 / frameRate
+        RemoveHandler flushTimer.Tick, AddressOf flushBuffer
         AddHandler flushTimer.Tick, AddressOf flushBuffer
         g = Graphics.FromImage(PBorigin.Image)
         If antiAlias = True Then
@@ -158,6 +161,7 @@ Public Class Graph2018
         Xstart = GOriginX
         Ystart = GOriginY + UnitY * (maxY - minY)
         g.DrawString(gTitle, MyFont, MyBrush, Xstart, Ystart - CInt(0.5 * FontSize))
+        AxisPen.Dispose() : BasePen.Dispose() : MyFont.Dispose() : MyBrush.Dispose()
         flushTimer.Enabled = True
     End Sub
 

@@ -56,9 +56,9 @@ Public Class GraphTests
     <Fact>
     Public Sub GradientPenColoursAndClamps()
         Dim gradient As New Graph2018.GradientPen(1)
-        ' The first value sets the top of the range, and a lower one the bottom.
-        gradient.Pen(2)
+        ' Rising values set both ends of the range.
         gradient.Pen(0)
+        gradient.Pen(2)
         Assert.Equal(Color.FromArgb(128, 0, 127), gradient.Pen(1).Color)
         Assert.Equal(Color.FromArgb(255, 0, 0), gradient.PenRedBlue(3, 0, 2).Color)
         Assert.Equal(Color.FromArgb(0, 0, 255), gradient.PenGreenBlue(-1, 0, 2).Color)

@@ -57,10 +57,18 @@ Public Class ProtocolTests
         Assert.InRange(CDbl(Run.txtgMIN.Text), -10.0, -5.0)
         Assert.Equal("0", Run.txtStuck.Text)
         Assert.True(Run.cbStart.Visible)
+        Run.txtEtot.Text = ""
+        Run.cbStart.PerformClick()
+        Assert.True(Run.cbStart.Visible)
+        Run.txtEtot.Text = "0.2"
     End Sub
 
     <Fact>
     Public Sub ClearBlanksGraphsAToDAndResetsRepeat()
+        Using fresh As New Protocol1()
+            fresh.Show()
+            fresh.Button1.PerformClick()
+        End Using
         Run.txtmaxRepeat.Text = ""
         Run.Button1.PerformClick()
         For Each graph In {Run.pbBP1, Run.pbBP2, Run.pbBP3, Run.pbBP4}
