@@ -43,8 +43,7 @@ Public Class Protocol1
     Dim Npoints As Double, sumX, sumY, sumX2, sumXY, detor As Double
 
     Public Sub cbStart_Click(sender As Object, e As EventArgs) Handles cbStart.Click
-        Dim x As String = Reflection.Assembly.GetExecutingAssembly().Location
-        TextBox4.Text = x
+        TextBox4.Text = Reflection.Assembly.GetExecutingAssembly().Location
         ' Text that is not a number is reported here, and Start stays for the next try.
         Try
             ReadForm()
