@@ -334,7 +334,7 @@ Public Class Protocol1
         sumMSE = 0
         ' Only every 128th sample is compared and plotted. For a 1 to 390 ms window at dt 0.01,
         ' indices 128 to 38912 give 304 samples.
-        Dim number As Long = 128
+        Dim sampleInterval As Long = 128
         ADR = 0
         Do
             ' Bounds are in ms and ADR is a sample index, so dividing by dt converts them. 1 ms
@@ -350,7 +350,7 @@ Public Class Protocol1
             graphtimeCourse.PlotPoint(Target(0, ADR), Target(1, ADR), Color.Red, 1, 1)
             graphtimeCourse.PlotPoint(Mout(0, ADR), Mout(1, ADR), Color.Black, 1, 1)
 
-            ADR += number
+            ADR += sampleInterval
         Loop While ADR < DataPoints
         My.Application.DoEvents()
 
