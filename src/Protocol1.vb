@@ -467,7 +467,7 @@ Public Class Protocol1
             Do
 
                 Call EXPLORE()
-                If FAILs <> NumPara Then GoTo line3
+                If FAILs <> NumPara Then GoTo patternMove
                 valueY = Log10(MIN)
 
 
@@ -483,7 +483,7 @@ Public Class Protocol1
             leastMIN = MIN
 
             Exit Do
-line3:
+patternMove:
             ' Advance is the move found by exploring around the base point BP.
             For i = 1 To NumPara : Advance(i) = NP(i) - BP(i) : Next i
 
@@ -496,7 +496,7 @@ line3:
                 Call PlotBPMSE()
                 ' The evaluation budget is the x-axis end of the step and MSE plots. Changing
                 ' maxX3 changes when a search gives up.
-                If Eval > maxX3 Then GoTo line11
+                If Eval > maxX3 Then GoTo searchEnd
                 ' MinSto keeps the base error so it can be restored if the jump does not pay off.
                 MinSto = MIN
                 Call givenEquation()
@@ -509,17 +509,17 @@ line3:
                     For i = 1 To NumPara
                         ' The pattern continues only if the new move is larger than CrtStp in some
                         ' parameter.
-                        If Abs(Advance(i)) > EPS Then GoTo line5
+                        If Abs(Advance(i)) > EPS Then GoTo continuePattern
                     Next i
                 End If
                 Exit Do
-line5:
+continuePattern:
             Loop
             ' The search falls back to the base point's error. The outer loop then resets NP to
             ' BP.
             MIN = MinSto
         Loop
-line11:
+searchEnd:
 
         If MIN < leastMIN Then leastMIN = MIN
 
